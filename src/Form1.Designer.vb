@@ -280,7 +280,6 @@ Partial Class Form1
         Me.GroupBox3.Controls.Add(Me.RadioButton16)
         Me.GroupBox3.Controls.Add(Me.RadioButton17)
         Me.GroupBox3.Controls.Add(Me.RadioButton18)
-        Me.GroupBox3.Controls.Add(Me.siki0)
         Me.GroupBox3.ForeColor = System.Drawing.Color.Yellow
         Me.GroupBox3.Location = New System.Drawing.Point(8, 232)
         Me.GroupBox3.Name = "GroupBox3"
@@ -339,7 +338,8 @@ Partial Class Form1
         '
         'siki0
         '
-        Me.siki0.Location = New System.Drawing.Point(232, 0)
+        Me.siki0.ForeColor = System.Drawing.Color.Yellow
+        Me.siki0.Location = New System.Drawing.Point(240, 232)
         Me.siki0.Name = "siki0"
         Me.siki0.Size = New System.Drawing.Size(112, 16)
         Me.siki0.TabIndex = 3
@@ -684,6 +684,7 @@ Partial Class Form1
         Me.Controls.Add(Me.siki2)
         Me.Controls.Add(Me.siki6)
         Me.Controls.Add(Me.siki4)
+        Me.Controls.Add(Me.siki0)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox5)

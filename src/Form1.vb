@@ -73,9 +73,6 @@ Public Class Form1
             RadioButton6.Checked = False
         End If
 
-        ' siki1 to siki6 sit on the form itself, while siki0 sits in GroupBox3, so siki0 can be
-        ' checked together with one of them. This chain gives siki1 to siki6 priority and then
-        ' clears siki0.
         If siki1.Checked = True Then
             tmp2.Text = 1
             siki2.Checked = False
