@@ -11,8 +11,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Every group needs a choice before this runs. A tmp label with no choice keeps its earlier
-    ''' text, which at first is the designer text that CDbl cannot convert.
+    ''' A tmp label with no choice keeps its earlier text, which at first is the designer text
+    ''' that CDbl cannot convert, so nothing is calculated until every group has a choice.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If RadioButton1.Checked = True Then
@@ -156,11 +156,13 @@ Public Class Form1
             tmp4.Text = 0
         End If
 
-        If yatin.Text = "" Then
+        If Not IsNumeric(yatin.Text) Then
             MessageBox.Show("家賃が入力されていません。入力されないまま計算しようとしても計算できません。", "計算できません", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Me.Close()
-            ' Close does not end this handler, so Exit Sub keeps CDbl from running on the empty
-            ' rent.
+            ' Exit Sub keeps CDbl from running on a rent that is empty or not a number.
+            Exit Sub
+        End If
+        If Not (IsNumeric(tmp1.Text) And IsNumeric(tmp2.Text) And IsNumeric(tmp3.Text) And IsNumeric(tmp4.Text) And IsNumeric(hoken.Text) And IsNumeric(sonota.Text)) Then
+            MessageBox.Show("選ばれていない項目か、数字でない金額があります。", "計算できません", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 

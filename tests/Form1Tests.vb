@@ -54,13 +54,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyRentShowsMessageAndClosesForm()
-        Dim form As Form1 = ShownForm()
-        Find(form, "yatin").Text = ""
-        Dim kekka As Control = Find(form, "kekka")
-        Assert.Equal("計算できません", BoxCaption(AddressOf CType(Find(form, "Button1"), Button).PerformClick))
-        Assert.True(form.IsDisposed)
-        Assert.Equal("", kekka.Text)
+    Public Sub MissingOrNonNumericInputShowsMessageAndKeepsForm()
+        Using form As Form1 = ShownForm()
+            Dim click As Action = AddressOf CType(Find(form, "Button1"), Button).PerformClick
+            ' No group has a choice yet.
+            Assert.Equal("計算できません", BoxCaption(click))
+            Check(form, "RadioButton1", "siki2", "naka05", "my1")
+            For Each input As String() In {New String() {"yatin", ""}, New String() {"yatin", "abc"}, New String() {"hoken", ""}}
+                Find(form, "yatin").Text = "80000"
+                Find(form, input(0)).Text = input(1)
+                Assert.Equal("計算できません", BoxCaption(click))
+            Next
+            Assert.False(form.IsDisposed)
+            Assert.Equal("", Find(form, "kekka").Text)
+        End Using
     End Sub
 
     <Fact>
